@@ -115,7 +115,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub MenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem15.Click
         Dim dem As New RunProgramForm
         dem.Show()
     End Sub
@@ -146,7 +146,7 @@ Public Class Form1
 
     Private Sub MenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem30.Click
         Try
-            ICEngine.startProc("COMMAND.COM", Nothing)
+            If Not CBool(ICEngine.startProc("COMMAND.COM", Nothing)) Then Throw New Exception(errorSTRs.fileNotExist)
         Catch ex As Exception
             ICEngine.appcrashed("F1/StartProc", "Unable to start the requested application: " & ex.Message.ToString)
         End Try
@@ -154,7 +154,7 @@ Public Class Form1
 
     Private Sub MenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem31.Click
         Try
-            ICEngine.startProc("CMD.exe", Nothing)
+            If Not CBool(ICEngine.startProc("CMD.exe", Nothing)) Then Throw New Exception(errorSTRs.fileNotExist)
         Catch ex As Exception
             ICEngine.appcrashed("F1/StartProc", "Unable to start the requested application: " & ex.Message.ToString)
         End Try
