@@ -24,6 +24,7 @@ Module UpdateServer
     Sub Serve(ByVal stream As NetworkStream, ByVal root As String)
         Dim reader As New StreamReader(stream, Encoding.ASCII)
         Dim requestLine As String = reader.ReadLine()
+        If requestLine Is Nothing Then Return
         Do While Not String.IsNullOrEmpty(reader.ReadLine())
         Loop
         Dim target As String = requestLine.Split(" "c)(1)
