@@ -60,8 +60,17 @@ Public Class StripTests
                                t.Stop()
                                strip.MenuItem23.PerformClick()
                            End Sub
+        Dim stillRunning = False
+        Dim guard As New Timer With {.Interval = 5000}
+        AddHandler guard.Tick, Sub()
+                                   stillRunning = True
+                                   strip.Close()
+                               End Sub
         t.Start()
+        guard.Start()
         Application.Run(strip)
+        guard.Dispose()
+        Assert.False(stillRunning)
         Assert.True(strip.IsDisposed)
         Assert.Empty(Application.OpenForms)
     End Sub
