@@ -118,13 +118,9 @@ Public Class StripTests
         Dim log = Probe("net")
         strip.MenuItem5.PerformClick()
         Dim map = Opened(Of App.MapNetworkDriveForm)().Single()
-        Dim message = ""
-        Answer(Sub(box)
-                   message = MessageOf(box)
-                   Press(box, "OK")
-               End Sub)
+        Dim message = AnswerOk()
         map.Button1.PerformClick()
-        Assert.Equal(App.errorSTRs.dirNotExist, message)
+        Assert.Equal(App.errorSTRs.dirNotExist, message())
         Assert.False(map.IsDisposed)
         Pump()
         Assert.False(File.Exists(log))
@@ -158,13 +154,9 @@ Public Class StripTests
         strip.MenuItem26.PerformClick()
         Dim run = Opened(Of App.RunProgramForm)().Single()
         run.TextBox1.Text = "no-such-program"
-        Dim message = ""
-        Answer(Sub(box)
-                   message = MessageOf(box)
-                   Press(box, "OK")
-               End Sub)
+        Dim message = AnswerOk()
         run.Button1.PerformClick()
-        Assert.Equal(App.errorSTRs.fileNotExist, message)
+        Assert.Equal(App.errorSTRs.fileNotExist, message())
     End Sub
 
     <Fact>

@@ -83,6 +83,16 @@ Module UI
         b.PerformClick()
     End Sub
 
+    ''' <summary>Answers the next MsgBox with OK; the function returned gives its message.</summary>
+    Function AnswerOk() As Func(Of String)
+        Dim message = ""
+        Answer(Sub(box)
+                   message = MessageOf(box)
+                   Press(box, "OK")
+               End Sub)
+        Return Function() message
+    End Function
+
     ''' <summary>The message of a MsgBox, which Mono draws rather than holding in a control.</summary>
     Function MessageOf(ByVal box As Form) As String
         Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
