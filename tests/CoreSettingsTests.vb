@@ -5,11 +5,9 @@ Imports App = CoreGUI_V1._2._4_Enterprise_B123702_Backport
 Public Class CoreSettingsTests
     Implements IDisposable
 
-    Const Updater As String = "c:\cgui\programs\onlineupdates\cguiupd32nt.exe"
-
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
-        File.Delete(Updater)
+        File.Delete(UpdaterModule)
     End Sub
 
     Private Function OpenSettings() As App.CoreSettings
@@ -82,7 +80,7 @@ Public Class CoreSettingsTests
     <Fact>
     Public Sub ManageShowsTheUpdaterModuleAndRemovesIt()
         Dim settings = OpenSettings()
-        File.WriteAllText(Updater, "module")
+        File.WriteAllText(UpdaterModule, "module")
         Dim name = "", before = "", after = ""
         Answer(Sub(manager)
                    Dim m = CType(manager, App.modmgr)
@@ -96,7 +94,7 @@ Public Class CoreSettingsTests
         Assert.Equal("cguiupd32nt", name)
         Assert.Equal("Installed", before)
         Assert.Equal("Not installed", after)
-        Assert.False(File.Exists(Updater))
+        Assert.False(File.Exists(UpdaterModule))
     End Sub
 
     <Fact>

@@ -5,11 +5,9 @@ Imports App = CoreGUI_V1._2._4_Enterprise_B123702_Backport
 Public Class EngineTests
     Implements IDisposable
 
-    Const Updater As String = "c:\cgui\programs\onlineupdates\cguiupd32nt.exe"
-
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
-        File.Delete(Updater)
+        File.Delete(UpdaterModule)
     End Sub
 
     ''' <summary>Shows the update type dialog, lets answer work it, and returns its choice.</summary>
@@ -32,7 +30,7 @@ Public Class EngineTests
 
     <Fact>
     Public Sub UpdateTypeReturnsTheCheckedChoiceOrCancelled()
-        File.WriteAllText(Updater, "module")
+        File.WriteAllText(UpdaterModule, "module")
         Assert.Equal("CoreGUI", ChooseUpdateType(Sub(d) d.Button1.PerformClick()))
         Assert.Equal("cguiupd32nt", ChooseUpdateType(Sub(d)
                                                          d.RadioButton2.Checked = True

@@ -5,6 +5,8 @@ Imports App = CoreGUI_V1._2._4_Enterprise_B123702_Backport
 ''' Drives the program's windows the way a user would, and cleans up after each test.
 ''' </summary>
 Module UI
+    ''' <summary>Where the program downloads the updater module, and where selupdtype and modmgr look for it.</summary>
+    Public Const UpdaterModule As String = "c:\cgui\programs\onlineupdates\cguiupd32nt.exe"
     ReadOnly originalPath As String = Environment.GetEnvironmentVariable("PATH")
     ReadOnly timers As New List(Of Timer)
 

@@ -54,7 +54,7 @@ Public Class UpdateTests
 
     Public Sub New(ByVal channel As UpdateChannel)
         Me.channel = channel
-        For Each name In {Downloads & "cguiupd32nt.exe", Downloads & "larch.txt", Downloads & "lbld.txt", Cached, Update}
+        For Each name In {UpdaterModule, Downloads & "larch.txt", Downloads & "lbld.txt", Cached, Update}
             File.Delete(name)
         Next
         settings.Show()
@@ -73,7 +73,7 @@ Public Class UpdateTests
 
     ''' <summary>Mono looks for the updater that GetUpdates starts under /CGUI, then runs that name in the working folder.</summary>
     Private Shared Sub LinkUpdater()
-        Dim downloaded = Path.GetFullPath(Downloads & "cguiupd32nt.exe")
+        Dim downloaded = Path.GetFullPath(UpdaterModule)
         Directory.CreateDirectory("/CGUI/programs/OnlineUpdates")
         Process.Start("ln", "-sf """ & downloaded & """ /CGUI/programs/OnlineUpdates/cguiupd32nt.exe").WaitForExit()
         Process.Start("ln", "-sf """ & downloaded & """ ""C:\CGUI\programs\OnlineUpdates\cguiupd32nt.exe""").WaitForExit()
@@ -90,7 +90,7 @@ Public Class UpdateTests
                         End Sub)
         Assert.False(File.Exists(Cached))
         Assert.Equal("Mandatory update for CoreGUI Updater completed! You may now check CoreGUI for updates.", message)
-        Assert.Equal(File.ReadAllBytes(Path.Combine(channel.Folder, "cguiupd32nt/latest/cguiupd32nt.exe")), File.ReadAllBytes(Downloads & "cguiupd32nt.exe"))
+        Assert.Equal(File.ReadAllBytes(Path.Combine(channel.Folder, "cguiupd32nt/latest/cguiupd32nt.exe")), File.ReadAllBytes(UpdaterModule))
 
         LinkUpdater()
         CheckForUpdates(Sub(choice) Press(choice, "OK"), Sub(box) Press(box, "Yes"))
@@ -122,7 +122,7 @@ Public Class UpdateTests
         Assert.Equal(0, settings.ProgressBar1.Value)
         settings.GetUpdates("bogus")
         Assert.Contains("no update information can be collected for the request package 'bogus'", settings.TextBox2.Text)
-        Assert.False(File.Exists(Downloads & "cguiupd32nt.exe"))
+        Assert.False(File.Exists(UpdaterModule))
         Assert.Empty(Opened(Of App.appcrash)())
     End Sub
 
