@@ -94,7 +94,7 @@ Public Class CoreSettings
                     updlog("Reading larch...")
                     ProgressBar1.Increment(10)
                     Dim sr As New StreamReader("c:\cgui\programs\onlineupdates\larch.txt")
-                    Dim strTmp4 As String = sr.ReadToEnd
+                    Dim strTmp4 As String = sr.ReadToEnd.Trim
                     sr.Close()
                     updlog("Detected latest available arch as " + strTmp4)
                     updlog("Connecting to http://updates.example/instadl/ai/cgui/infdev/1.2.4-enterprise-backport/" + strTmp4 + "/latest.txt")
@@ -106,7 +106,7 @@ Public Class CoreSettings
                     updlog("Getting latest build to download...complete!")
                     updlog("Parsing build information... [lbld]")
                     Dim srb As New StreamReader("c:\cgui\programs\onlineupdates\lbld.txt")
-                    Dim strTmpb As String = srb.ReadToEnd
+                    Dim strTmpb As String = srb.ReadToEnd.Trim
                     srb.Close()
                     ProgressBar1.Increment(10)
                     Dim bld As String
@@ -162,6 +162,7 @@ Public Class CoreSettings
         Opacity = ICEngine.appopacit
         Try
             Dim strWriter As New StreamWriter("C:\cgui\programs\f1\opacity.inf")
+            strWriter.Close()
         Catch ex As Exception
 
         End Try

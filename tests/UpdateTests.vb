@@ -2,8 +2,9 @@ Imports System.Net
 Imports App = CoreGUI_V1._2._4_Enterprise_B123702_Backport
 
 ''' <summary>
-''' Serves an update channel laid out as the real one through the update server stand-in on a free
-''' port of 127.0.0.1, and sends the program's downloads there as http_proxy does.
+''' Serves an update channel laid out as the real one, its version files ending with a line break,
+''' through the update server stand-in on a free port of 127.0.0.1, and sends the program's
+''' downloads there as http_proxy does.
 ''' </summary>
 Public Class UpdateChannel
     Implements IDisposable
@@ -14,8 +15,8 @@ Public Class UpdateChannel
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(Folder, "x86/B123703"))
         Directory.CreateDirectory(Path.Combine(Folder, "cguiupd32nt/latest"))
-        File.WriteAllText(Path.Combine(Folder, "latest.txt"), "x86")
-        File.WriteAllText(Path.Combine(Folder, "x86/latest.txt"), "B123703")
+        File.WriteAllText(Path.Combine(Folder, "latest.txt"), "x86" & vbCrLf)
+        File.WriteAllText(Path.Combine(Folder, "x86/latest.txt"), "B123703" & vbCrLf)
         File.WriteAllText(Path.Combine(Folder, "x86/B123703/CoreGUI.exe"), "build B123703")
         File.Copy("cguiupd32nt.exe", Path.Combine(Folder, "cguiupd32nt/latest/cguiupd32nt.exe"), True)
         Dim free As New Sockets.TcpListener(IPAddress.Loopback, 0)
@@ -108,8 +109,8 @@ Public Class UpdateTests
                    Answer(Sub(later) Press(later, "OK"))
                End Sub)
         settings.GetUpdates("CoreGUI")
-        Assert.Equal("x86", File.ReadAllText(Downloads & "larch.txt"))
-        Assert.Equal("B123703", File.ReadAllText(Downloads & "lbld.txt"))
+        Assert.Equal("x86" & vbCrLf, File.ReadAllText(Downloads & "larch.txt"))
+        Assert.Equal("B123703" & vbCrLf, File.ReadAllText(Downloads & "lbld.txt"))
         Assert.Equal("build B123703", File.ReadAllText(Update))
         Assert.Equal("An update for CoreGUI has been downloaded. Do you want to apply it now?", message)
         Assert.Contains("Detected latest build as B123703", settings.TextBox2.Text)
