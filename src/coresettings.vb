@@ -94,24 +94,20 @@ Public Class CoreSettings
                     updlog("Reading larch...")
                     ProgressBar1.Increment(10)
                     Dim sr As New StreamReader("c:\cgui\programs\onlineupdates\larch.txt")
-                    Dim strTmp4 As String = sr.ReadToEnd.Trim
+                    Dim arch As String = sr.ReadToEnd.Trim
                     sr.Close()
-                    updlog("Detected latest available arch as " + strTmp4)
-                    updlog("Connecting to http://updates.example/instadl/ai/cgui/infdev/1.2.4-enterprise-backport/" + strTmp4 + "/latest.txt")
-                    Dim arch As String
-                    arch = strTmp4
+                    updlog("Detected latest available arch as " + arch)
+                    updlog("Connecting to http://updates.example/instadl/ai/cgui/infdev/1.2.4-enterprise-backport/" + arch + "/latest.txt")
                     updlog("Getting latest build to download...")
-                    wc.DownloadFile("http://updates.example/instadl/ai/cgui/infdev/1.2.4-enterprise-backport/" + strTmp4 + "/latest.txt", "c:\cgui\programs\onlineupdates\lbld.txt")
+                    wc.DownloadFile("http://updates.example/instadl/ai/cgui/infdev/1.2.4-enterprise-backport/" + arch + "/latest.txt", "c:\cgui\programs\onlineupdates\lbld.txt")
                     ProgressBar1.Increment(10)
                     updlog("Getting latest build to download...complete!")
                     updlog("Parsing build information... [lbld]")
                     Dim srb As New StreamReader("c:\cgui\programs\onlineupdates\lbld.txt")
-                    Dim strTmpb As String = srb.ReadToEnd.Trim
+                    Dim bld As String = srb.ReadToEnd.Trim
                     srb.Close()
                     ProgressBar1.Increment(10)
-                    Dim bld As String
-                    bld = strTmpb
-                    updlog("Detected latest build as " + strTmpb)
+                    updlog("Detected latest build as " + bld)
                     updlog("Connecting to http://updates.example/instadl/ai/cgui/infdev/1.2.4-enterprise-backport/" + arch + "/" + bld + "/CoreGUI.exe")
                     wc.DownloadFile("http://updates.example/instadl/ai/cgui/infdev/1.2.4-enterprise-backport/" + arch + "/" + bld + "/CoreGUI.exe", "C:\cgui\programs\onlineupdates\potupd.exe")
                     updlog("Update downloaded successfully!")
@@ -155,10 +151,7 @@ Public Class CoreSettings
     End Sub
 
     Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
-        Dim trr As Double
-        trr = TrackBar1.Value
-        trr = trr / 1000
-        ICEngine.appopacit = trr
+        ICEngine.appopacit = TrackBar1.Value / 1000
         Opacity = ICEngine.appopacit
         Try
             Dim strWriter As New StreamWriter("C:\cgui\programs\f1\opacity.inf")
