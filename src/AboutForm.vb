@@ -12,8 +12,8 @@ Public Class AboutForm
     End Sub
 
     Private Sub AboutForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Using als2 As New Form1()
-            Label1.Text = als2.appname & " " & als2.appver
+        Using strip As New Form1()
+            Label1.Text = strip.appname & " " & strip.appver
         End Using
     End Sub
 

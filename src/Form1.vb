@@ -116,8 +116,8 @@ Public Class Form1
     End Sub
 
     Private Sub MenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem15.Click
-        Dim dem As New RunProgramForm
-        dem.Show()
+        Dim runprog As New RunProgramForm
+        runprog.Show()
     End Sub
 
     Private Sub MenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem20.Click
@@ -126,8 +126,8 @@ Public Class Form1
     End Sub
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
-        Dim cew As New MapNetworkDriveForm
-        cew.Show()
+        Dim mapdrive As New MapNetworkDriveForm
+        mapdrive.Show()
     End Sub
 
     Private Sub ContextMenu1_Popup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenu1.Popup
@@ -140,8 +140,8 @@ Public Class Form1
     End Sub
 
     Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
-        Dim dem As New RunProgramForm
-        dem.Show()
+        Dim runprog As New RunProgramForm
+        runprog.Show()
     End Sub
 
     Private Sub MenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem30.Click

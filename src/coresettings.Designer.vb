@@ -4,7 +4,7 @@ Partial Class CoreSettings
     'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
-            als2.logger.Close()
+            strip.logger.Close()
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If

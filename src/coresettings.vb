@@ -1,7 +1,7 @@
 Imports System.Threading, System.Runtime.CompilerServices, System.Net, System.Security.Permissions, System.Security.AccessControl, System.Runtime.InteropServices, System.Runtime.InteropServices.ComTypes, system.io
 
 Public Class CoreSettings
-    Dim als2 As New Form1()
+    Dim strip As New Form1()
     Public Sub New()
         MyBase.New()
 
@@ -10,11 +10,11 @@ Public Class CoreSettings
     End Sub
 
     Private Sub CoreSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        produinfo.Text = als2.appname & " " & als2.appver & ""
-        branchversion.Text = als2.apptyp
-        als2.logger.Show()
-        als2.logger.Label1.Text = als2.logger.Label1.Text + " for CoreSettings"
-        als2.logger.Log("[CoreSettings] Init complete.")
+        produinfo.Text = strip.appname & " " & strip.appver & ""
+        branchversion.Text = strip.apptyp
+        strip.logger.Show()
+        strip.logger.Label1.Text = strip.logger.Label1.Text + " for CoreSettings"
+        strip.logger.Log("[CoreSettings] Init complete.")
         GroupBox5.Text = System.Windows.Forms.Screen.PrimaryScreen.DeviceName.ToString()
         Label14.Text = ICEngine.GetScreenResolution()
     End Sub
