@@ -148,7 +148,7 @@ Public Class Form1
         Try
             If Not CBool(ICEngine.startProc("COMMAND.COM", Nothing)) Then Throw New Exception(errorSTRs.fileNotExist)
         Catch ex As Exception
-            ICEngine.appcrashed("F1/StartProc", "Unable to start the requested application: " & ex.Message.ToString)
+            ICEngine.appcrashed("F1/StartProc", "Unable to start the requested application: " & ex.Message)
         End Try
     End Sub
 
@@ -156,7 +156,7 @@ Public Class Form1
         Try
             If Not CBool(ICEngine.startProc("CMD.exe", Nothing)) Then Throw New Exception(errorSTRs.fileNotExist)
         Catch ex As Exception
-            ICEngine.appcrashed("F1/StartProc", "Unable to start the requested application: " & ex.Message.ToString)
+            ICEngine.appcrashed("F1/StartProc", "Unable to start the requested application: " & ex.Message)
         End Try
     End Sub
 

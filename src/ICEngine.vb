@@ -105,7 +105,7 @@ Module ICEngine
         Catch e As Exception
             ' After the crash window opens, no value is set, so the caller gets Nothing rather
             ' than True or False.
-            appcrashed("ICEngine I/O Operation", "An error occurred creating directory '" & directoryname & "'. The error caught was " & e.Message.ToString)
+            appcrashed("ICEngine I/O Operation", "An error occurred creating directory '" & directoryname & "'. The error caught was " & e.Message)
         End Try
     End Function
 
@@ -116,7 +116,7 @@ Module ICEngine
             File.Delete(filename)
             Return True
         Catch e As Exception
-            appcrashed("ICEngine I/O Operation", "An error occurred deleting file '" & filename & "'. The error caught was " & e.Message.ToString)
+            appcrashed("ICEngine I/O Operation", "An error occurred deleting file '" & filename & "'. The error caught was " & e.Message)
             Return False
         End Try
     End Function
@@ -152,11 +152,11 @@ Module ICEngine
             ' In Visual Basic a String compared with Nothing is also true for "", so empty
             ' arguments start the process with no arguments at all.
             If startarguments = Nothing Then
-                Process.Start(proc.ToString)
+                Process.Start(proc)
 
                 Return True
             End If
-            Process.Start(proc.ToString, startarguments)
+            Process.Start(proc, startarguments)
 
             Return True
         Catch ex As Exception

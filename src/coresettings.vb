@@ -10,12 +10,12 @@ Public Class CoreSettings
     End Sub
 
     Private Sub CoreSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        produinfo.Text = strip.appname & " " & strip.appver & ""
+        produinfo.Text = strip.appname & " " & strip.appver
         branchversion.Text = strip.apptyp
         strip.logger.Show()
         strip.logger.Label1.Text = strip.logger.Label1.Text + " for CoreSettings"
         strip.logger.Log("[CoreSettings] Init complete.")
-        GroupBox5.Text = System.Windows.Forms.Screen.PrimaryScreen.DeviceName.ToString()
+        GroupBox5.Text = System.Windows.Forms.Screen.PrimaryScreen.DeviceName
         Label14.Text = ICEngine.GetScreenResolution()
     End Sub
 
@@ -31,9 +31,9 @@ Public Class CoreSettings
         TextBox1.AppendText(System.Environment.NewLine + "OS Version          : " & Environment.OSVersion.ToString)
         TextBox1.AppendText(System.Environment.NewLine + "Hostname            : " + Environment.MachineName)
         TextBox1.AppendText(System.Environment.NewLine + "User Name           : " + Environment.UserName)
-        TextBox1.AppendText(System.Environment.NewLine + "Domain              : " + Environment.UserDomainName.ToString)
+        TextBox1.AppendText(System.Environment.NewLine + "Domain              : " + Environment.UserDomainName)
         TextBox1.AppendText(System.Environment.NewLine + "Screen Resolution   : " + CStr(Screen.PrimaryScreen.Bounds.Width) + "x" + CStr(Screen.PrimaryScreen.Bounds.Height))
-        TextBox1.AppendText(System.Environment.NewLine + "Screen              : " + Screen.PrimaryScreen.DeviceName.ToString)
+        TextBox1.AppendText(System.Environment.NewLine + "Screen              : " + Screen.PrimaryScreen.DeviceName)
         TextBox1.AppendText(System.Environment.NewLine + "CoreGUI Location    : " + Environment.CommandLine)
     End Sub
 
@@ -120,13 +120,13 @@ Public Class CoreSettings
                             Process.Start("C:\CGUI\programs\OnlineUpdates\cguiupd32nt.exe")
                             updlog("The standalone updater application has started, please continue there.")
                         Catch ex As Exception
-                            ICEngine.appcrashed("GetUpdates", "GetUpdates encountered an issue whilst gathering updates. The specified error was: " + ex.Message.ToString)
+                            ICEngine.appcrashed("GetUpdates", "GetUpdates encountered an issue whilst gathering updates. The specified error was: " + ex.Message)
                         End Try
                     Else
                         MsgBox("The update can be installed at a later date.", MsgBoxStyle.Information)
                     End If
                 Catch ex As Exception
-                    ICEngine.appcrashed("GetUpdates", "GetUpdates encountered an issue whilst gathering updates. The specified error was: " + ex.Message.ToString)
+                    ICEngine.appcrashed("GetUpdates", "GetUpdates encountered an issue whilst gathering updates. The specified error was: " + ex.Message)
                 End Try
             Case "cguiupd32nt"
                 updlog("Requesting updates for CoreGUI Updater (x32) (NT/Backport)....")
@@ -140,7 +140,7 @@ Public Class CoreSettings
                         MsgBox("An error occurred whilst updating the CoreGUI Standalone updater application, the download completed, but the file could not be found.", MsgBoxStyle.Critical)
                     End If
                 Catch ex As Exception
-                    ICEngine.appcrashed("GetUpdates", "GetUpdates encountered an issue whilst gathering updates. The specified error was: " + ex.Message.ToString)
+                    ICEngine.appcrashed("GetUpdates", "GetUpdates encountered an issue whilst gathering updates. The specified error was: " + ex.Message)
                 End Try
             Case "Cancelled"
                 ProgressBar1.Value = 0
@@ -159,7 +159,7 @@ Public Class CoreSettings
         Catch ex As Exception
 
         End Try
-        opacstat.Text = CStr(TrackBar1.Value / 10) & "%"
+        opacstat.Text = TrackBar1.Value / 10 & "%"
     End Sub
 
     Sub switchsettab(page2go2 As String)
