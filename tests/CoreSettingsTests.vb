@@ -1,7 +1,7 @@
 Imports System.Net
 Imports App = CoreGUI_V1._2._4_Enterprise_B123702_Backport
 
-''' <summary>CoreSettings' jobs, each from the button or label the user clicks.</summary>
+''' <summary>What CoreSettings does, each from the button or label the user clicks.</summary>
 Public Class CoreSettingsTests
     Implements IDisposable
 

@@ -1,7 +1,7 @@
 Imports System.Drawing
 Imports App = CoreGUI_V1._2._4_Enterprise_B123702_Backport
 
-''' <summary>The update type dialog, and the ICEngine parts that the jobs rest on.</summary>
+''' <summary>The update type dialog, and the ICEngine parts that the windows rest on.</summary>
 Public Class EngineTests
     Implements IDisposable
 

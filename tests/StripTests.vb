@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports System.Reflection
 Imports App = CoreGUI_V1._2._4_Enterprise_B123702_Backport
 
-''' <summary>The strip's jobs: start, clock, the Apps menu and each item it opens or starts.</summary>
+''' <summary>The strip: its start, the clock, the Apps menu and each item it opens or starts.</summary>
 Public Class StripTests
     Implements IDisposable
 
